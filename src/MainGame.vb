@@ -220,6 +220,7 @@ Public Class MainGame
             boardFile.WriteLine(Count(Col2))
             boardFile.WriteLine(Date.Today.ToString("d"))
         End Using
-        Leaderboard.Clearer()
+        ' The leaderboard reads the file once, when it is created, so an earlier one is dropped.
+        Leaderboard = Nothing
     End Sub
 End Class

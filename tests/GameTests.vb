@@ -59,6 +59,20 @@ Public Class GameTests
     End Sub
 
     <Fact>
+    Sub TheLeaderboardShowsTheSecondOfTwoWinsAsTheMostRecent()
+        Run(Sub()
+                Play(StartGame(), "1,2,1,2,1,2,1", "Ann")
+                My.Forms.MainGame.Pauser.PerformClick()
+                My.Forms.Pause.Menuu.PerformClick()
+                Play(StartGame(), "1,2,1,2,1,2,1", "Bob")
+                My.Forms.MainGame.Pauser.PerformClick()
+                My.Forms.Pause.Menuu.PerformClick()
+                My.Forms.MainMenu.Lead.PerformClick()
+                Assert.Equal("Bob", My.Forms.Leaderboard.ListBox10.Items(0))
+            End Sub)
+    End Sub
+
+    <Fact>
     Sub PauseResumesTheBoardOrGoesBackToTheMenuForANewOne()
         Run(Sub()
                 Dim game = StartGame()
