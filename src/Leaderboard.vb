@@ -2,9 +2,9 @@ Public Class Leaderboard
 
     ''' <summary>
     ''' Each saved win takes four lines, so this is the last array index: 12 lines give 12 / 4 - 1 =
-    ''' 2. It is read once, when the form is created.
+    ''' 2, and no file or no lines give -1. It is read once, when the form is created.
     ''' </summary>
-    Dim LineCount = System.IO.File.ReadAllLines("Z:\LeaderBoard.txt").Length / 4 - 1
+    Dim LineCount = If(System.IO.File.Exists("LeaderBoard.txt"), System.IO.File.ReadAllLines("LeaderBoard.txt").Length, 0) / 4 - 1
     Dim Names(LineCount) As String
     Dim Winner(LineCount) As String
     Dim Disc(LineCount) As Integer
@@ -18,7 +18,8 @@ Public Class Leaderboard
         ListBox8.Items.Add("Date Won")
     End Sub
     Sub Inputter()
-        FileOpen(1, "Z:\LeaderBoard.txt", OpenMode.Input)
+        If LineCount < 0 Then Exit Sub
+        FileOpen(1, "LeaderBoard.txt", OpenMode.Input)
         For i = 0 To LineCount
             Try
                 Input(1, Names(i))

@@ -123,6 +123,8 @@ Public Class MainGame
         While Disc.Location.y < 597 - 84 * ColumnHeight
             Disc.Location = New Point(Xpos, Disc.Location.Y + 5)
             Task.Delay(5).Wait()
+            Controls("Button" & Column).Refresh()
+            Disc.Refresh()
         End While
         ' DiscVal advances only after blue, so each red and blue pair share an index. 21 of each
         ' fill the 42 cells.
@@ -195,11 +197,11 @@ Public Class MainGame
         For I = 0 To 3
             If Win(I, 1) >= 3 Then
                 Names = InputBox("Red Wins after placing " & Count(0) & " discs. What is your name?")
-                If String.IsNullOrWhiteSpace(Names) = False Then Writer("Red", 0)
+                Writer("Red", 0)
                 Exit Sub
             ElseIf Win(I, 2) >= 3 Then
                 Names = InputBox("Blue Wins after placing " & Count(1) & " discs. What is your name?")
-                If String.IsNullOrWhiteSpace(Names) = False Then Writer("Blue", 1)
+                Writer("Blue", 1)
                 Exit Sub
             End If
         Next
@@ -211,8 +213,10 @@ Public Class MainGame
                 If c.Name.Substring(0, 5) = "Butto" Then c.Hide()
             End If
         Next
+        ' A win with no name ends the game unsaved.
+        If String.IsNullOrWhiteSpace(Names) Then Exit Sub
         Dim path As String
-        path = String.Format("Z:\LeaderBoard.txt")
+        path = String.Format("LeaderBoard.txt")
         ' Each win appends four lines: name, colour, disc count and short date.
         Using boardFile As IO.StreamWriter = IO.File.AppendText(path)
             boardFile.WriteLine(Names)

@@ -40,7 +40,7 @@ Public Class GameTests
                 Dim game = StartGame()
                 Assert.Equal(prompt, Play(game, columns, "Ann"))
                 Dim words = prompt.Split(" "c)
-                Assert.Equal({"Ann", words(0), words(4), Date.Today.ToString("d")}, IO.File.ReadAllLines("Z:\LeaderBoard.txt"))
+                Assert.Equal({"Ann", words(0), words(4), Date.Today.ToString("d")}, IO.File.ReadAllLines("LeaderBoard.txt"))
                 Assert.Equal(0, ColumnButtonsShown(game))
                 game.Pauser.PerformClick()
                 My.Forms.Pause.Menuu.PerformClick()
@@ -50,11 +50,15 @@ Public Class GameTests
     End Sub
 
     <Fact>
-    Sub AWinWithNoNameSavesNothing()
+    Sub AWinWithNoNameSavesNothingAndEndsTheGame()
         Run(Sub()
                 Dim game = StartGame()
                 Play(game, "1,2,1,2,1,2,1", " ")
-                Assert.False(IO.File.Exists("Z:\LeaderBoard.txt"))
+                Assert.False(IO.File.Exists("LeaderBoard.txt"))
+                Assert.Equal(0, ColumnButtonsShown(game))
+                game.Pauser.PerformClick()
+                My.Forms.Pause.Resumer.PerformClick()
+                Assert.Equal(0, ColumnButtonsShown(game))
             End Sub)
     End Sub
 

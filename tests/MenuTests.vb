@@ -22,7 +22,7 @@ Public Class MenuTests
     Sub TheLeaderboardShowsTheTenFewestDiscsAndTheMostRecentWin()
         Run(Sub()
                 Dim discs = {20, 7, 15, 9, 30, 12, 8, 25, 10, 11, 14}
-                IO.File.WriteAllLines("Z:\LeaderBoard.txt", discs.SelectMany(Function(n) {"P" & n, If(n Mod 2 = 0, "Red", "Blue"), n.ToString(), Date.Today.ToString("d")}))
+                IO.File.WriteAllLines("LeaderBoard.txt", discs.SelectMany(Function(n) {"P" & n, If(n Mod 2 = 0, "Red", "Blue"), n.ToString(), Date.Today.ToString("d")}))
                 My.Forms.MainMenu.Show()
                 My.Forms.MainMenu.Lead.PerformClick()
                 Dim board = My.Forms.Leaderboard
@@ -36,6 +36,20 @@ Public Class MenuTests
                 board.Menuu.PerformClick()
                 Assert.True(My.Forms.MainMenu.Visible)
                 Assert.True(board.IsDisposed)
+            End Sub)
+    End Sub
+
+    <Theory>
+    <InlineData(False)>
+    <InlineData(True)>
+    Sub TheLeaderboardOpensEmptyBeforeAnyWinIsSaved(fileMade As Boolean)
+        Run(Sub()
+                If fileMade Then IO.File.WriteAllText("LeaderBoard.txt", "")
+                My.Forms.MainMenu.Show()
+                My.Forms.MainMenu.Lead.PerformClick()
+                Assert.True(My.Forms.Leaderboard.Visible)
+                Assert.Empty(My.Forms.Leaderboard.ListBox5.Items)
+                Assert.Empty(My.Forms.Leaderboard.ListBox9.Items)
             End Sub)
     End Sub
 End Class
