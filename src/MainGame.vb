@@ -207,7 +207,7 @@ Public Class MainGame
         Next
     End Sub
 
-    Private Sub Writer(Col As String, Col2 As Integer)
+    Private Sub Writer(Colour As String, ColourIndex As Integer)
         For Each c As Control In Me.Controls
             If TypeOf c Is Button Then
                 If c.Name.Substring(0, 5) = "Butto" Then c.Hide()
@@ -220,8 +220,8 @@ Public Class MainGame
         ' Each win appends four lines: name, colour, disc count and short date.
         Using boardFile As IO.StreamWriter = IO.File.AppendText(path)
             boardFile.WriteLine(Names)
-            boardFile.WriteLine(Col)
-            boardFile.WriteLine(Count(Col2))
+            boardFile.WriteLine(Colour)
+            boardFile.WriteLine(Count(ColourIndex))
             boardFile.WriteLine(Date.Today.ToString("d"))
         End Using
         ' The leaderboard reads the file once, when it is created, so an earlier one is dropped.
