@@ -215,10 +215,8 @@ Public Class MainGame
         Next
         ' A win with no name ends the game unsaved.
         If String.IsNullOrWhiteSpace(Names) Then Exit Sub
-        Dim path As String
-        path = String.Format("LeaderBoard.txt")
         ' Each win appends four lines: name, colour, disc count and short date.
-        Using boardFile As IO.StreamWriter = IO.File.AppendText(path)
+        Using boardFile As IO.StreamWriter = IO.File.AppendText("LeaderBoard.txt")
             boardFile.WriteLine(Names)
             boardFile.WriteLine(Colour)
             boardFile.WriteLine(Count(ColourIndex))
