@@ -46,9 +46,9 @@ Public Class MainGame
                 If c.Name.Substring(0, 5) = "Butto" Then
                     c.Show()
                     DirectCast(c, Button).Image = My.Resources.Clear
-                    AddHandler DirectCast(c, Button).MouseHover, AddressOf Button_MouseHover
-                    AddHandler DirectCast(c, Button).MouseLeave, AddressOf Button_MouseLeave
-                    AddHandler DirectCast(c, Button).Click, AddressOf HandleButtonClick
+                    AddHandler c.MouseHover, AddressOf Button_MouseHover
+                    AddHandler c.MouseLeave, AddressOf Button_MouseLeave
+                    AddHandler c.Click, AddressOf HandleButtonClick
                 End If
             End If
         Next
